@@ -11,7 +11,7 @@ Public Class alarmForm
     Public diaryNum As Integer
 
     Public altime As DateTime
-    Public alarmLn As Integer
+    Public alarmLn As Integer = Len(alarmrec0)
     Public alarmrec0 As alarmRec
     Public alarmEndi As Integer
     Public alarmrecnum As Integer
@@ -38,7 +38,7 @@ Public Class alarmForm
         <VBFixedString(100)> Dim Bpath50 As String
     End Structure 'for the Util.Dty 2 
     Public Utilfile0 As Utilfil
-    Public utln As Integer
+    Public utln As Integer = Len(Utilfile0)
 
     ''' <summary>
     ''' The field order and widths must match the file layout. The widths add up to 460 characters.
@@ -63,14 +63,14 @@ Public Class alarmForm
     End Structure 'alarmRec.dty3 
     'Attempting to Enlarge this file (3) will require a Convert routine ---  Enlarge16
     'Start by enlarging the TestBed Record length and adding extra lines into Dty  3 file
-    Public User0() As User
+    Public User0(50) As User
 
     Public Structure User
         <VBFixedString(2)> Dim userNum0 As String
         <VBFixedString(14)> Dim username0 As String '(saves .dty Var)
     End Structure 'user.dty (1)
 
-    Public Userln As Integer
+    Public Userln As Integer = Len(User0(0))
 
     Sub LOADFile(ByVal openname As String, ByRef endi As Integer, ByVal typ As Integer, ByVal ln As Integer)
         Dim openfile As String
