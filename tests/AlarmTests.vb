@@ -82,7 +82,7 @@ Public Class AlarmTests
         Dim r = Record(dir, 1)
         Assert.Equal("1".PadRight(10) & "0".PadRight(10) & " 0 0 0  ", r.Substring(0, 28))
         Assert.Equal("00:00", r.Substring(202, 5))
-        Assert.Equal(Record(Sample(), 2), Record(dir, 2))
+        Assert.Equal(Record(Path.Combine(Here, "diary"), 2), Record(dir, 2))
     End Sub
 
     <Fact>
@@ -159,7 +159,7 @@ Public Class AlarmTests
         Assert.Equal("Green Leaf Cafe", Trim(form.alarmrec0.name0))
         form.alarmrec0.name0 = "Changed"
         form.loadNoPath(file, endi, 3, 4, form.alarmLn)
-        Assert.Equal(Record(Sample(), 2), Record(dir, 2))
+        Assert.Equal(Record(Path.Combine(Here, "diary"), 2), Record(dir, 2))
         Assert.Equal(Record(dir, 2).Replace("Green Leaf Cafe".PadRight(40), "Changed".PadRight(40)), Record(dir, 3))
     End Sub
 
