@@ -74,6 +74,7 @@ Public Class alarmForm
 
     Sub LOADFile(ByVal openname As String, ByRef endi As Integer, ByVal typ As Integer, ByVal ln As Integer)
         Dim openfile As String
+        Dim tries As Integer
 
         On Error GoTo Abort
 
@@ -107,9 +108,10 @@ Public Class alarmForm
         Exit Sub
 Abort:  'Bad Record or filename
         ' Error 70 means the file is in use. The empty loop is only a delay, and Resume retries
-        ' the same statement with no limit for as long as the file stays locked.
-        If Err.Number = 70 Then 'in use - wait
+        ' the same statement up to 1000 times; after that the message is shown.
+        If Err.Number = 70 And tries < 1000 Then 'in use - wait
             Dim ti As Integer
+            tries = tries + 1
             For ti = 1 To 1000000 : Next
             Resume
         End If
@@ -121,6 +123,7 @@ Abort:  'Bad Record or filename
     Sub loadNoPath(ByVal openname As String, ByRef endi As Integer, ByRef rcnum As Integer, ByVal typ As Integer, ByVal ln As Integer)
         'As this sub loads a specific record number (rcnum)
         Dim openfile As String
+        Dim tries As Integer
 
         openfile = openname
         On Error GoTo Abort ' Could not open file or record not found
@@ -143,10 +146,11 @@ Abort:  'Bad Record or filename
         FileClose(1)
         Exit Sub
 Abort:  'Bad Record or filename This happens when the file is open
-        ' Errors 70 and 75 are retried the same way, with a beep on each try, so a file that stays
-        ' locked keeps this sub waiting.
-        If Err.Number = 70 Or Err.Number = 75 Then
+        ' Errors 70 and 75 are retried the same way, with a beep on each try, up to 1000 times, so
+        ' a file that stays locked or cannot be opened ends in the message.
+        If (Err.Number = 70 Or Err.Number = 75) And tries < 1000 Then
             Dim ti As Integer
+            tries = tries + 1
             For ti = 1 To 1000000 : Next
             Beep()
             Resume
@@ -283,8 +287,8 @@ Nopath:
     End Sub
 
     Private Sub res5But_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles res5But.Click
-        ' Only the HH:mm text is stored later. For example, 23:50 plus 30 gives "00:20", and the
-        ' day fields stay as they were.
+        ' The HH:mm text and the date of altime are stored later. For example, 23:50 plus 30 gives
+        ' "00:20" on the next day.
         altime = altime.AddMinutes(5)
         timeLabel.Text = Format(altime, "HH:mm")
     End Sub
@@ -314,6 +318,9 @@ Nopath:
 
         ' Restoring diaryNum makes the record active again at the new time.
         alarmrec0.alarmtime0 = timeLabel.Text
+        alarmrec0.day0 = Format(altime, "dd")
+        alarmrec0.month0 = Format(altime, "MM")
+        alarmrec0.year0 = Format(altime, "yyyy")
         alarmrec0.diarynum0 = diaryNum.ToString.PadRight(10)
         loadNoPath("alarmRec.Dy4", alarmEndi, alarmrecnum, 4, alarmLn)
 

@@ -83,6 +83,15 @@ Public Class AlarmTests
         Assert.Equal("1".PadRight(10) & "0".PadRight(10) & " 0 0 0  ", r.Substring(0, 28))
         Assert.Equal("00:00", r.Substring(202, 5))
         Assert.Equal(Record(Path.Combine(Here, "diary"), 2), Record(dir, 2))
+        ' A folder in place of the record file gives a message on each read and write, not a hang.
+        File.Delete(Path.Combine(dir, "alarmRec.Dy4"))
+        Directory.CreateDirectory(Path.Combine(dir, "alarmRec.Dy4"))
+        p = Alarm("1", dir)
+        Click("OK")
+        Click("OK")
+        Click("Stop")
+        Click("OK")
+        Ends(p)
     End Sub
 
     <Fact>
