@@ -298,7 +298,7 @@ Nopath:
         timeLabel.Text = Format(altime, "HH:mm")
     End Sub
 
-    Private Sub res15But_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles res15But.Click
+    Private Sub res30But_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles res30But.Click
         altime = altime.AddMinutes(30)
         timeLabel.Text = Format(altime, "HH:mm")
     End Sub
