@@ -157,7 +157,7 @@ Abort:  'Bad Record or filename This happens when the file is open
         End If
         FileClose(1)
         endi = 0
-        MsgBox(openname & " Record could not be loaded " & Str(Err.Number) & " - " & Err.Description, 48 + 4096)
+        MsgBox(openname & " Record could not be loaded " & Str(Err.Number) & " - " & Err.Description, vbExclamation + vbSystemModal)
     End Sub 'LoadNoPath
 
     Sub LoadNetPath(ByVal pathnew As String)
@@ -165,7 +165,7 @@ Abort:  'Bad Record or filename This happens when the file is open
         On Error GoTo Nopath
         pathnew = Trim(pathnew)
         ' A folder counts as valid only if it holds catnames.fil. Otherwise netpath is left blank,
-        ' and a NO answer (7) ends the program.
+        ' and a No answer ends the program.
         If Microsoft.VisualBasic.Right(pathnew, 1) <> "\" Then pathnew = pathnew & "\"
         Dim pathFile As New FileInfo(pathnew & "catnames.fil")
         If pathFile.Exists = False Then
@@ -178,11 +178,11 @@ Nopath:
         ' Reset closes every open file before the message is shown.
         Reset()
         If MsgBox(netpath & vbCr & "Files were not found or Network not found. " & vbCr & "Press YES to fix or change" & vbCr _
-                  & "Press NO to exit", 4 + 16 + 4096, "Invalid Path or Network Path") = 7 Then
+                  & "Press NO to exit", vbYesNo + vbCritical + vbSystemModal, "Invalid Path or Network Path") = vbNo Then
             End
         End If
         MsgBox("Network path has been set but not saved to the GarroNex Folder " & vbCr & CurDir() & vbCr & _
-               "PLEASE Check Company Setups.", 48 + 4096)
+               "PLEASE Check Company Setups.", vbExclamation + vbSystemModal)
         netpath = ""
     End Sub 'LoadNetPath
 
