@@ -122,13 +122,11 @@ Abort:  'Bad Record or filename
 
     Sub loadNoPath(ByVal openname As String, ByRef endi As Integer, ByRef rcnum As Integer, ByVal typ As Integer, ByVal ln As Integer)
         'As this sub loads a specific record number (rcnum)
-        Dim openfile As String
         Dim tries As Integer
 
-        openfile = openname
         On Error GoTo Abort ' Could not open file or record not found
 
-        FileOpen(1, openfile, OpenMode.Random, OpenAccess.Default, OpenShare.LockReadWrite, ln)
+        FileOpen(1, openname, OpenMode.Random, OpenAccess.Default, OpenShare.LockReadWrite, ln)
         endi = Val(Format(LOF(1) / ln, "0"))
 
         If typ = 2 Then 'Used
